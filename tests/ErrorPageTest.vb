@@ -1,6 +1,3 @@
-Imports System.Net.Http
-Imports Xunit
-
 Public Class ErrorPageTest
     <Fact>
     Public Sub FailedRequestEndsOnErrorPageNamingItsPath()
